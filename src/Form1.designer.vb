@@ -14,6 +14,53 @@ Partial Class Form1
     'Wird vom Windows Form-Designer benötigt.
     Private components As System.ComponentModel.IContainer
 
+    Private Sub InitializeComponent()
+        MnuSpiel_neu = New ToolStripMenuItem("Neues Spiel")
+        ToolStripSeparator1 = New ToolStripSeparator
+        MnuSpiel_Ende = New ToolStripMenuItem("Ende")
+        MnuSpiele = New ToolStripMenuItem("Spiel", Nothing, MnuSpiel_neu, ToolStripSeparator1, MnuSpiel_Ende)
+        MnuSound_an = New ToolStripMenuItem("an") With {.Checked = True}
+        MnuSound_aus = New ToolStripMenuItem("aus")
+        MnuSounds = New ToolStripMenuItem("Sound", Nothing, MnuSound_an, MnuSound_aus)
+        MnuInfo_anleitung = New ToolStripMenuItem("Anleitung")
+        ToolStripSeparator2 = New ToolStripSeparator
+        MnuInfo_allgemei = New ToolStripMenuItem("Allgemein")
+        MnuInformation = New ToolStripMenuItem("Information", Nothing, MnuInfo_anleitung, ToolStripSeparator2, MnuInfo_allgemei)
+        MenuStrip1 = New MenuStrip
+        MenuStrip1.Items.AddRange({MnuSpiele, MnuSounds, MnuInformation})
+        Controls.Add(MenuStrip1)
+        Setze(New GroupBox, "GroupBox2", "Begriff", Me, 12, 30, 536, 50)
+        Setze(New GroupBox, "GroupBox1", "Buchstaben", Me, 12, 85, 536, 85)
+        For i = 0 To 25
+            If i < 15 Then Setze(New TextBox With {.ReadOnly = True}, "Txt" & i, "", GroupBox2, 10 + i * 34, 20, 30, 20)
+            AddHandler Setze(New Button, "Cmd" & Chr(65 + i), Chr(65 + i), GroupBox1, 10 + (i Mod 13) * 40, 20 + (i \ 13) * 30, 36, 26).Click, AddressOf Buchstabe
+        Next
+        Setze(New GroupBox, "GroupBox3", "Stufe", Me, 12, 175, 150, 95)
+        Setze(New RadioButton With {.Checked = True}, "RadioButton1", "leicht", GroupBox3, 10, 20, 120, 22)
+        Setze(New RadioButton, "RadioButton2", "mittel", GroupBox3, 10, 42, 120, 22)
+        Setze(New RadioButton, "RadioButton3", "schwer", GroupBox3, 10, 64, 120, 22)
+        Setze(New TextBox, "TxtBegriff", "", Me, 180, 185, 240, 20)
+        Setze(New Button, "CmdBegriff", "Begriff raten", Me, 430, 183, 118, 24)
+        Setze(New Label, "Label1", "Fehler:", Me, 180, 215, 50, 20)
+        Setze(New Label, "LblAktuell", "0", Me, 230, 215, 40, 20)
+        Setze(New Label, "LblInfo", "", Me, 180, 245, 240, 20)
+        Setze(New Button, "CmdEnde", "Ende", Me, 430, 243, 118, 24)
+        LstAlle = New ListBox
+        LstAlle.Items.AddRange(New Object() {"HAUS", "SCHMETTERLING", "BAUM", "AUTO", "BLUME", "SONNE", "KATZE", "APFEL", "TISCH", "FAHRRAD"})
+        AcceptButton = CmdBegriff
+        ClientSize = New Size(560, 280)
+        Text = "Begriffe raten"
+    End Sub
+
+    'Gibt c Text und Lage, fügt es in ziel ein und setzt das Feld name.
+    Private Function Setze(c As Control, name As String, text As String, ziel As Control, x As Integer, y As Integer, breite As Integer, hoehe As Integer) As Control
+        c.Text = text
+        c.SetBounds(x, y, breite, hoehe)
+        ziel.Controls.Add(c)
+        GetType(Form1).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Me, c, Nothing)
+        Return c
+    End Function
+
     Friend WithEvents CmdBegriff As Button
     Friend WithEvents CmdEnde As Button
     Friend WithEvents MenuStrip1 As MenuStrip
