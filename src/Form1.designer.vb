@@ -117,7 +117,7 @@ Partial Class Form1
     Friend WithEvents Label3 As Label
     Friend WithEvents LblEnde As Label
     Friend WithEvents LblAktuell As Label
-    Friend WithEvents LbLAlle As Label
+    Friend WithEvents LblAlle As Label
     Friend WithEvents LstAlle As ListBox
     Friend WithEvents LstPosition As ListBox
     Friend WithEvents TxtBegriff As TextBox
