@@ -24,8 +24,8 @@ Partial Class Form1
         MnuSounds = New ToolStripMenuItem("Sound", Nothing, MnuSound_an, MnuSound_aus)
         MnuInfo_anleitung = New ToolStripMenuItem("Anleitung")
         ToolStripSeparator2 = New ToolStripSeparator
-        MnuInfo_allgemei = New ToolStripMenuItem("Allgemein")
-        MnuInformation = New ToolStripMenuItem("Information", Nothing, MnuInfo_anleitung, ToolStripSeparator2, MnuInfo_allgemei)
+        MnuInfo_allgemein = New ToolStripMenuItem("Allgemein")
+        MnuInformation = New ToolStripMenuItem("Information", Nothing, MnuInfo_anleitung, ToolStripSeparator2, MnuInfo_allgemein)
         MenuStrip1 = New MenuStrip
         MenuStrip1.Items.AddRange({MnuSpiele, MnuSounds, MnuInformation})
         Controls.Add(MenuStrip1)
@@ -133,7 +133,7 @@ Partial Class Form1
     Friend WithEvents MnuSpiel_Ende As ToolStripMenuItem
     Friend WithEvents MnuInfo_anleitung As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
-    Friend WithEvents MnuInfo_allgemei As ToolStripMenuItem
+    Friend WithEvents MnuInfo_allgemein As ToolStripMenuItem
     Friend WithEvents MnuSound_an As ToolStripMenuItem
     Friend WithEvents MnuSound_aus As ToolStripMenuItem
     Friend WithEvents LblInfoPunkt As Label

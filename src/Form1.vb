@@ -68,7 +68,7 @@ Public Class Form1
         MsgBox("Buchstaben klicken oder den Begriff eingeben. Fehler: leicht 9, mittel 6, schwer 3.")
     End Sub
 
-    Private Sub Allgemein() Handles MnuInfo_allgemei.Click
+    Private Sub Allgemein() Handles MnuInfo_allgemein.Click
         MsgBox("Begriffe raten mit " & LstAlle.Items.Count & " Begriffen")
     End Sub
 
